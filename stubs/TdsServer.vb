@@ -53,7 +53,7 @@ Public Class TdsServer
     End Sub
 
     ' Splits a batch at the semicolons outside quotes and brackets.
-    Public Shared Function Statements(sql As String) As List(Of String)
+    Private Shared Function Statements(sql As String) As List(Of String)
         Dim parts As New List(Of String)
         Dim start = 0
         Dim quote As Char = Nothing
@@ -116,8 +116,6 @@ Public Class TdsServer
                                     Fail(reply, ex.Message, If(type = &H1, &HFD, &HFE))
                                 End Try
                             End SyncLock
-                        Case &H6
-                            Done(reply, &HFD, &H20, 0, 0)
                     End Select
                     Send(stream, reply)
                 Loop
