@@ -2,6 +2,7 @@
 ' 127.0.0.1 that takes what System.Data.SqlClient sends for M_25_医薬品TableAdapter (PRELOGIN without
 ' encryption, LOGIN7 with any login, SQL batches, sp_executesql RPCs with NVarChar and Int parameters)
 ' and runs each statement in SQLite (Mono.Data.Sqlite), with the database file attached as dbo.
+' A new database gets KPS_DB.sql, its NVARCHAR lengths checked as SQL Server checks them.
 ' Result columns come back as NVARCHAR.
 Public Class TdsServer
     Implements IDisposable
@@ -28,7 +29,8 @@ Public Class TdsServer
         Using tables As New SqliteCommand("SELECT count(*) FROM dbo.sqlite_master", database)
             If CLng(tables.ExecuteScalar()) = 0 Then
                 For Each statement In Statements(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "KPS_DB.sql")))
-                    Using create As New SqliteCommand(statement, database)
+                    ' SQLite keeps longer text than a column declares: a CHECK refuses it, as SQL Server does
+                    Using create As New SqliteCommand(Regex.Replace(statement, "(\[[^\]]+\])\s+NVARCHAR\s*\((\d+)\)", "$0 CHECK (length($1) <= $2)"), database)
                         create.ExecuteNonQuery()
                     End Using
                 Next

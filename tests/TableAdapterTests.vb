@@ -86,9 +86,10 @@ Public Class TableAdapterTests
     End Sub
 
     <Fact>
-    Public Sub ADuplicateHot13GivesSqlException()
+    Public Sub ADuplicateHot13OrATooLongValueGivesSqlException()
         InsertTwoDrugs()
         Assert.Throws(Of SqlException)(Function() adapter.Insert("1234567890123", "別の薬", Nothing, Nothing, Nothing, Nothing, Nothing))
+        Assert.Throws(Of SqlException)(Function() adapter.Insert("1111111111111", "新薬", Nothing, Nothing, "内服薬", Nothing, Nothing))
         Assert.Equal("アスピリン錠", adapter.GetData().FindByHOT13("1234567890123").告示名称)
     End Sub
 
